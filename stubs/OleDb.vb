@@ -29,7 +29,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbDataAdapter
         Friend ReadOnly Adapter As New Mono.Data.Sqlite.SqliteDataAdapter()
-        Private _selectCommand As OleDbCommand
 
         Public Sub New()
         End Sub
@@ -38,12 +37,8 @@ Namespace Global.System.Data.OleDb
             SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
         End Sub
 
-        Public Property SelectCommand() As OleDbCommand
-            Get
-                Return _selectCommand
-            End Get
+        Public WriteOnly Property SelectCommand() As OleDbCommand
             Set(ByVal value As OleDbCommand)
-                _selectCommand = value
                 Adapter.SelectCommand = value.Command
             End Set
         End Property

@@ -80,21 +80,21 @@ Public Class DsStudentTests
     <Fact>
     Public Sub ChangeEventsReachHandlersWithTypedRow()
         Dim ds As New DsStudent()
+        Dim row As DsStudent.tablestuRow = Nothing
         Dim seen As New List(Of String)
-        Dim handler As DsStudent.tablestuRowChangeEventHandler =
-            Sub(sender, e) seen.Add(e.Action.ToString() & " " & e.Row.idno)
-        AddHandler ds.tablestu.tablestuRowChanging, Sub(sender, e) seen.Add("Changing")
-        AddHandler ds.tablestu.tablestuRowChanged, Sub(sender, e) seen.Add("Changed")
-        AddHandler ds.tablestu.tablestuRowChanged, handler
-        AddHandler ds.tablestu.tablestuRowDeleting, Sub(sender, e) seen.Add("Deleting " & e.Row.idno)
-        AddHandler ds.tablestu.tablestuRowDeleted, Sub(sender, e) seen.Add("Deleted " & e.Action.ToString())
+        Dim record = Function(name As String) New DsStudent.tablestuRowChangeEventHandler(
+            Sub(sender, e) seen.Add(name & " " & e.Action.ToString() & " " & (e.Row Is row).ToString()))
+        AddHandler ds.tablestu.tablestuRowChanging, record("Changing")
+        AddHandler ds.tablestu.tablestuRowChanged, record("Changed")
+        AddHandler ds.tablestu.tablestuRowDeleting, record("Deleting")
+        AddHandler ds.tablestu.tablestuRowDeleted, record("Deleted")
 
-        Dim row As DsStudent.tablestuRow = ds.tablestu.AddtablestuRow("Fall River", 30, 3.5!, "1111", "CI", "Ann Smith", "MA", "2000")
+        row = ds.tablestu.AddtablestuRow("Fall River", 30, 3.5!, "1111", "CI", "Ann Smith", "MA", "2000")
         row.AcceptChanges()
         seen.Clear()
         row.name = "Ann Jones"
         row.Delete()
-        Assert.Equal(New String() {"Changing", "Changed", "Change 1111", "Deleting 1111", "Deleted Delete"}, seen.ToArray())
+        Assert.Equal(New String() {"Changing Change True", "Changed Change True", "Deleting Delete True", "Deleted Delete True"}, seen.ToArray())
     End Sub
 
     <Fact>
