@@ -110,7 +110,7 @@ Public Class LookupAddTests
         CType(Find("cboDrive"), ComboBox).SelectedIndex = 2
         Click("btnIdnoDrive")
         Assert.Equal("12121", Find("txtAddIdno").Text)
-        Assert.Equal("125", Find("txtAddDrive").Text)
+        Assert.Equal("3", Find("txtAddDrive").Text)
     End Sub
 
     <Fact>
@@ -122,7 +122,7 @@ Public Class LookupAddTests
         Find("txtAddAmtCont").Text = "42.5"
         Assert.Equal("42.5", ClickClosingMessageBox("btnDonation"))
         Dim saved As Object() = Assert.Single(Donations("DIdno = '33333'"))
-        Assert.Equal(New Object() {124L, New Date(2001, 3, 4), 42.5}, saved)
+        Assert.Equal(New Object() {2L, New Date(2001, 3, 4), 42.5}, saved)
     End Sub
 
     <Fact>

@@ -61,9 +61,9 @@ Partial Public Class frmLookupAdd
         'This information is in the donor2000 file
 
         'The Array was filled with IdNo and the corresponsing Name 
-        'IdnoNameArray(0).aIdno="123" corresponds to aName="Children's Drive"
-        'IdnoNameArray(1).aIdno="124" corresponds to aName="Lunch Drive"
-        'IdnoNameArray(2).aIdno="125" corresponds to aName="Shelter Drive"
+        'IdnoNameArray(0).aIdno="1" corresponds to aName="Children's Drive"
+        'IdnoNameArray(1).aIdno="2" corresponds to aName="Lunch Drive"
+        'IdnoNameArray(2).aIdno="3" corresponds to aName="Shelter Drive"
 
         FillCombo()
 
@@ -81,9 +81,9 @@ Partial Public Class frmLookupAdd
         'Fill array from Idnos and Names of Drives.  (Donors2000 and Drive2000)
 
         'assign idnos
-        IdnoNameArray(0).aIdno = "123"
-        IdnoNameArray(1).aIdno = "124"
-        IdnoNameArray(2).aIdno = "125"
+        IdnoNameArray(0).aIdno = "1"
+        IdnoNameArray(1).aIdno = "2"
+        IdnoNameArray(2).aIdno = "3"
 
         'assign names
         IdnoNameArray(0).aName = "Children's Drive"
