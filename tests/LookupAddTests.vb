@@ -126,16 +126,19 @@ Public Class LookupAddTests
     End Sub
 
     <Fact>
-    Public Sub DonationWithBadAmountOrDateAddsNoRow()
-        Click("btnIdnoDrive")
+    Public Sub DonationWithBadDriveAmountOrDateIsReportedAndAddsNoRow()
         Dim before As Integer = Donations("1 = 1").Count
         Find("txtAddDate").Text = "2001-03-04"
+        Find("txtAddAmtCont").Text = "10"
+        Assert.Contains("DDriveNo", ClickClosingMessageBox("btnDonation"))
+        Click("btnIdnoDrive")
         Find("txtAddAmtCont").Text = "ten"
-        Assert.Throws(Of InvalidCastException)(Function() ClickClosingMessageBox("btnDonation"))
+        Assert.Contains("ten", ClickClosingMessageBox("btnDonation"))
         Find("txtAddDate").Text = "someday"
         Find("txtAddAmtCont").Text = "10"
-        Assert.Throws(Of ArgumentException)(Function() ClickClosingMessageBox("btnDonation"))
+        Assert.Contains("someday", ClickClosingMessageBox("btnDonation"))
         Assert.Equal(before, Donations("1 = 1").Count)
+        Assert.True(form.Visible)
     End Sub
 
 End Class

@@ -158,12 +158,16 @@ Partial Public Class frmLookupAdd
         drDonationRow = donationDT.NewRow
         'construct donation datarow from textboxes
         drDonationRow("DIdno") = txtAddIdno.Text
-        drDonationRow("DDriveNo") = txtAddDrive.Text
-        ' The text is converted to the column's type when assigned; text that won't convert throws
-        ' and no row is added.
-        drDonationRow("DDateCont") = txtAddDate.Text
-        ' A non-numeric amount throws here, before the row is added, so nothing is saved.
-        drDonationRow("DAmtCont") = CDbl(txtAddAmtCont.Text)
+        ' The text is converted to the column's type when assigned; text that won't convert, or a
+        ' non-numeric amount, is reported and no row is added, so nothing is saved.
+        Try
+            drDonationRow("DDriveNo") = txtAddDrive.Text
+            drDonationRow("DDateCont") = txtAddDate.Text
+            drDonationRow("DAmtCont") = CDbl(txtAddAmtCont.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         'add datarow to source table
         donationDT.Rows.Add(drDonationRow)
