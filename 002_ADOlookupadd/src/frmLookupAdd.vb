@@ -24,16 +24,9 @@ Partial Public Class frmLookupAdd
     ''' Upper bound 2 gives three elements, indexes 0 to 2.
     ''' </summary>
     Dim IdnoNameArray(2) As IdnoName
-    Dim chkIndx As Single
     '==========================
 
     Private Sub frmLookupAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-        Dim myCommand As OleDbCommand
-        Dim rowsAffected As Double
-        Dim dateAdd As Date
-        Dim idno As String = txtAddIdno.Text
-        Dim drive As String = txtAddDrive.Text
 
         dataAdapterDonor.Fill(donorDT)
         dataAdapterDrive.Fill(driveDT)
@@ -98,8 +91,6 @@ Partial Public Class frmLookupAdd
         ' DataSource is set last so the list binds once, using the display and value members
         ' already chosen.
         cboDrive.DataSource = driveDT
-        Dim xxx As Integer
-
     End Sub
 
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
